@@ -6,9 +6,10 @@ Public Class Form1
         n = term.Text * 12
         ' Converts an annual percent to a monthly fraction, e.g. 6 becomes 0.005.
         r = rate.Text / 100 / 12
-        ' Annuity payment: principal × (r + r/((1+r)^n − 1)). A zero rate makes this 0/0, giving
-        ' NaN.
+        ' Annuity payment: principal × (r + r/((1+r)^n − 1)). A zero rate makes this 0/0, so it
+        ' pays principal / n instead.
         p = ((r) + (r / (((1 + r) ^ n) - 1))) * prc
+        If r = 0 Then p = prc / n
         payment.Text = Math.Round(p, 2)
     End Sub
 
