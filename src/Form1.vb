@@ -2,6 +2,10 @@ Public Class Form1
 
     Private Sub calculate_Click(sender As Object, e As EventArgs) Handles calculate.Click
         Dim prc, n, r As String, p As Double
+        If Not (IsNumeric(amount.Text) AndAlso IsNumeric(term.Text) AndAlso IsNumeric(rate.Text)) Then
+            MsgBox("Please enter a number in each field.")
+            Return
+        End If
         prc = amount.Text
         n = term.Text * 12
         ' Converts an annual percent to a monthly fraction, e.g. 6 becomes 0.005.

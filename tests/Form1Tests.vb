@@ -19,6 +19,25 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub CalculateAsksForNumbersInsteadOfFailing()
+        Using form As New Form1(), closer As New Timer With {.Interval = 500}
+            form.Show()
+            Dim asked As Form = Nothing
+            AddHandler closer.Tick, Sub()
+                                        asked = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) open IsNot form)
+                                        asked?.Close()
+                                    End Sub
+            Field(form, "amount").Text = "abc"
+            Field(form, "term").Text = "5"
+            Field(form, "rate").Text = "6"
+            closer.Start()
+            CType(Field(form, "calculate"), Button).PerformClick()
+            Assert.NotNull(asked)
+            Assert.Equal("", Field(form, "payment").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ClearEmptiesTheFourFields()
         Using form As New Form1()
             form.Show()
